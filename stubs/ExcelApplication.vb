@@ -89,10 +89,7 @@ Namespace Microsoft.Office.Interop.Excel
             Me.Cells = cells
         End Sub
 
-        Public Property Value As Object
-            Get
-                Return Cells.FirstCell().Value
-            End Get
+        Public WriteOnly Property Value As Object
             Set(value As Object)
                 Cells.Value = value
             End Set
@@ -109,10 +106,7 @@ Namespace Microsoft.Office.Interop.Excel
             End Get
         End Property
 
-        Public Property MergeCells As Boolean
-            Get
-                Return Cells.IsMerged()
-            End Get
+        Public WriteOnly Property MergeCells As Boolean
             Set(value As Boolean)
                 If value Then Cells.Merge() Else Cells.Unmerge()
             End Set
@@ -130,19 +124,13 @@ Namespace Microsoft.Office.Interop.Excel
             End Set
         End Property
 
-        Public Property WrapText As Boolean
-            Get
-                Return Cells.Style.Alignment.WrapText
-            End Get
+        Public WriteOnly Property WrapText As Boolean
             Set(value As Boolean)
                 Cells.Style.Alignment.WrapText = value
             End Set
         End Property
 
-        Public Property NumberFormat As String
-            Get
-                Return Cells.Style.NumberFormat.Format
-            End Get
+        Public WriteOnly Property NumberFormat As String
             Set(value As String)
                 Cells.Style.NumberFormat.Format = value
             End Set
@@ -173,10 +161,7 @@ Namespace Microsoft.Office.Interop.Excel
             Me.Cells = cells
         End Sub
 
-        Public Property Bold As Boolean
-            Get
-                Return Cells.Style.Font.Bold
-            End Get
+        Public WriteOnly Property Bold As Boolean
             Set(value As Boolean)
                 Cells.Style.Font.Bold = value
             End Set
