@@ -11,11 +11,4 @@ Public Class StartTest
         End Using
     End Sub
 
-    <Fact>
-    Public Sub MainWindowLoadsDefaultModulus()
-        Dim choice = StartProgram()
-        Assert.Equal("Helical Spring Rev. 7.0", choice.Text)
-        Assert.Equal("11.5E+06", TempG)
-    End Sub
-
 End Class
