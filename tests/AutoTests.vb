@@ -6,7 +6,7 @@ Public Class AutoTests
     Private ReadOnly Folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "HelicalSpringTest_" & Guid.NewGuid().ToString("N"))
     Private WithEvents Answer As New Timer With {.Interval = 200}
     Private FolderAnswer As DialogResult
-    Private Asked As New Collections.Generic.List(Of String)
+    Private ReadOnly Asked As New Collections.Generic.HashSet(Of Form)
 
     Public Sub New()
         IO.Directory.CreateDirectory(Folder)
@@ -21,7 +21,7 @@ Public Class AutoTests
     ' folder, and the closing question with No.
     Private Sub Answer_Tick(sender As Object, e As EventArgs) Handles Answer.Tick
         For Each dialog As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal).ToList()
-            Asked.Add(dialog.Text)
+            Asked.Add(dialog)
             If dialog.GetType().FullName.Contains("MessageBox") Then
                 dialog.DialogResult = DialogResult.No
             Else
