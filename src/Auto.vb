@@ -4,14 +4,16 @@ Module [Auto]
     Public DIAuto, DOAuto, USAuto As Single
 
     Public Sub AutoGenerate()
-        Dim XLapp As Object
+        Dim XLapp As Object = CreateObject("Excel.Application")
         Dim n As Short
+
+        XLapp.Workbooks.Add()
 
         CAuto = 4.0
 
         n = 5
 
-        Do While CAuto <= 16.0
+        Do While CAuto <= 16.1
 
             XLapp.Range("A" & n).Value = CAuto
 
@@ -38,7 +40,7 @@ Module [Auto]
             XLapp.Range("H" & n).Value = USAuto
 
             n = n + 1
-            ' Tenths add up in Single, so the last index may fall just short of 16.
+            ' Tenths add up in Single and run just past 16 (16.00003), hence the bound of 16.1.
             CAuto = CAuto + 0.1
 
         Loop

@@ -1,7 +1,7 @@
 ' Stand-in for Excel, which cannot be had here: CreateObject("Excel.Application") makes this
-' class. It has only the members that frmAutoInput calls, and hands the workbook on to ClosedXML,
-' so that SaveAs and Save write a real .xlsx. Excel's window is not rebuilt: Visible only keeps
-' its value.
+' class. It has only the members that frmAutoInput and Auto.AutoGenerate call, and hands the
+' workbook on to ClosedXML, so that SaveAs and Save write a real .xlsx. Excel's window is not
+' rebuilt: Visible only keeps its value.
 Imports Word = Microsoft.Office.Interop.Word
 
 Namespace Microsoft.Office.Interop.Excel
@@ -10,6 +10,11 @@ Namespace Microsoft.Office.Interop.Excel
     Public Class Application
         Public ReadOnly Property Workbooks As New Workbooks
         Public Property Visible As Boolean
+
+        ' A range of the active sheet: the first sheet of the workbook added last.
+        Public Function Range(address As String) As Range
+            Return Workbooks.Opened(Workbooks.Opened.Count - 1).Worksheets(1).Range(address)
+        End Function
 
         Public Sub Quit()
             For Each book As Workbook In Workbooks.Opened

@@ -72,6 +72,10 @@ Public Class AutoTests
         End Using
         Assert.False(My.Forms.frmWait.Visible)
         Assert.Equal(2, Asked.Count)
+
+        ' Auto.AutoGenerate, the older copy of the loop, fills a new workbook down to index 16.0.
+        AutoGenerate()
+        Assert.Equal(16.1, CAuto, 3)
     End Sub
 
     <Fact>
